@@ -17,6 +17,11 @@ Module Module1
         Return Not (NewMutexCreated = True)
     End Function
 
+    Public Sub Main()
+        If IsAlreadyRunning() Then Return
+        Application.Run(New Form With {.Text = "Version " & Version})
+    End Sub
+
     Public WebVersion As String
     Public Rad As Integer
     Public TimerZn As Integer
