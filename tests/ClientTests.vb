@@ -16,6 +16,13 @@ Public Class ClientTests
     End Sub
 
     <Fact>
+    Public Sub EachBitmapLoads()
+        For i = 1 To 14
+            Assert.IsType(Of System.Drawing.Bitmap)(My.Resources.ResourceManager.GetObject(CStr(i)))
+        Next
+    End Sub
+
+    <Fact>
     Public Sub SecondStartEndsAtOnce()
         Assert.False(IsAlreadyRunning())
         Module1.Main()
