@@ -1,5 +1,3 @@
-Imports Xunit
-
 Public Class ClientTests
     <Fact>
     Public Sub SettingsAnswerTheirDefaultsAndKeepWhatIsSet()
