@@ -14,7 +14,7 @@ Module Module1
         Dim NewMutexCreated As Boolean = False
         ' Unowned is enough: any open handle to this name makes later launches report running.
         InstanceMutex = New Mutex(False, "BooChat_Client", NewMutexCreated)
-        Return Not (NewMutexCreated = True)
+        Return Not NewMutexCreated
     End Function
 
     Public Sub Main()
