@@ -1,4 +1,3 @@
-Imports Microsoft.Win32
 Imports System.Threading
 
 Module Module1
